@@ -256,10 +256,10 @@ Public Class TaskScreen
         ' Visible check keeps a second copy from opening.
         timerTakeABreak.Stop()
         timerTakeABreak.Enabled = False
-        If notificationScreen.Visible = False Then
-            notificationScreen.Text = "It's time for a break!"
-            notificationScreen.labelTxt.Text = "It's time for a break! go for a drink of water, stretch your legs and take your eyes off the computer for a minute!. Your time has been paused for you to take a moment to relax."
-            notificationScreen.ShowDialog()
+        If customNotificationScreen.Visible = False Then
+            customNotificationScreen.Text = "It's time for a break!"
+            customNotificationScreen.labelTxt.Text = "It's time for a break! go for a drink of water, stretch your legs and take your eyes off the computer for a minute!. Your time has been paused for you to take a moment to relax."
+            customNotificationScreen.ShowDialog()
         End If
     End Sub
 
