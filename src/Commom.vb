@@ -19,7 +19,8 @@ Module Commom
     Dim uniqueTime As String = Format(Now, "hhmmss") & Date.Now.Millisecond
     ''' <summary>
     ''' This is read once, and the file paths below use this copy rather than the setting's current
-    ''' value.
+    ''' value, except that log and verifyDayFile point it at the Logs folder they create when the
+    ''' setting is empty.
     ''' </summary>
     Dim logDir As String = My.Settings.prefLogDir
     Dim DayName As String = Format(Now, "yyyy-MM-dd")
@@ -149,6 +150,7 @@ Module Commom
             System.IO.Directory.CreateDirectory(Application.StartupPath.ToString() + "\Logs\")
             My.Settings.prefLogDir = Application.StartupPath.ToString() + "\Logs\"
             My.Settings.Save()
+            logDir = My.Settings.prefLogDir
         ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir.ToString()) Then
             System.IO.Directory.CreateDirectory(My.Settings.prefLogDir.ToString())
         End If
@@ -282,6 +284,7 @@ Module Commom
                     System.IO.Directory.CreateDirectory(Application.StartupPath.ToString() + "\Logs\")
                     My.Settings.prefLogDir = Application.StartupPath.ToString() + "\Logs\"
                     My.Settings.Save()
+                    logDir = My.Settings.prefLogDir
                 ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir.ToString()) Then
                     System.IO.Directory.CreateDirectory(My.Settings.prefLogDir.ToString())
                 End If

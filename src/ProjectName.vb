@@ -20,6 +20,11 @@ Public Class ProjectName
             MessageBox.Show("Please type a name to your assignment", "Error", OK, Windows.Forms.MessageBoxIcon.Error)
         Else
             TaskScreen.labelProjectName.Text = txtProjectName.Text
+            ' mySource holds the stored names, so a name is added to the setting only once.
+            If Not mySource.Contains(txtProjectName.Text) Then
+                My.Settings.AutoComplete = My.Settings.AutoComplete & "|,|" & txtProjectName.Text
+                My.Settings.Save()
+            End If
             If My.Settings.prefAutoSimple = True Then
                 ' Show then Hide makes the default TaskScreen instance load and run its Load code,
                 ' unseen, before the simple-mode screen opens.

@@ -35,6 +35,8 @@ Public Class TaskScreen
             Commom.log(labelProjectName.Text, type, "Terminated", Started, FormatDateTime(Now()), Updated, pauseStarted, pauseEnded, pauseTrack, labelTasksNumber.Text, savedStart / 60, 1)
             MessageBox.Show("You are closing the assignment window without finishing it. A log file have been generated for backup purposes.", "Work Logged", MessageBoxButtons.OK)
         End If
+        ' The hotkey stops with its window, so the next assignment's screen counts each press once.
+        kbHook.Dispose()
 
     End Sub
 
@@ -268,12 +270,12 @@ Public Class TaskScreen
         End If
     End Sub
 
-    Private Sub btnSimple_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSimple.Click
+    Private Sub btnSimple_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSimple.Click, SimpleModeToolStripMenuItem.Click
         Me.Hide()
         SimpleModeScreen.Show()
     End Sub
 
-    Private Sub btnFinish_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFinish.Click
+    Private Sub btnFinish_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFinish.Click, FinishProjectToolStripMenuItem.Click
         If MessageBox.Show("Are you sure you want to finish this assignment?", "Question", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ' Set before Me.Close so FormClosing skips the "Terminated" log and message. Any other
             ' way of closing writes that log.

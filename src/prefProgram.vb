@@ -38,6 +38,7 @@ Public Class prefProgram
         End If
 
         My.Settings.prefLogDir = txtLogDir.Text.ToString()
+        My.Settings.prefNotTake = chkTake.Checked
         My.Settings.prefNotCustomMinutes = 15
         My.Settings.prefHotKey = comboHotKey.SelectedItem.ToString()
         My.Settings.prefAutoSimple = chkAutoSimple.Checked
