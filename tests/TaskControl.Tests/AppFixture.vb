@@ -35,6 +35,8 @@ Public Class AppFixture
         ' No test reaches the maker's site: without a stand-in, calls go to a closed local port.
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & FreePort())
         Run(Sub()
+                ' As the splash screen does on a first run, which reads runOnce before the reset.
+                If Settings.runOnce = 0 Then Settings.Reset()
                 Settings.runOnce = 1
                 Settings.prefLogDir = LogDir
                 Settings.Save()

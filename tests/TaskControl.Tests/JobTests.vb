@@ -46,7 +46,6 @@ Public Class JobTests
             Run(Sub()
                     Settings.LastExec = ""
                     Settings.RunTimes = 4
-                    Settings.Currency = "EUR"
                     Assert.True(saveInformation())
                     Assert.NotEqual("", Settings.LastExec)
                     Assert.True(MyProject.Forms.MainScreen.btnStart.Enabled)
@@ -61,7 +60,7 @@ Public Class JobTests
         Assert.Contains("uname=" & Environment.UserName, fields)
         Assert.Contains("runs=4", fields)
         Assert.Contains("version=6.5", fields)
-        Assert.Contains("cur=EUR", fields)
+        Assert.Contains("cur=USD", fields)
     End Sub
 
     <Fact>
@@ -203,6 +202,256 @@ Public Class JobTests
                     Next
                     Assert.Equal("0", task.labelTasksNumber.Text)
                     Assert.Equal("0", MyProject.Forms.SimpleModeScreen.labelSimpleTasksNumber.Text)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job07_Clocks_SinceStartLessPausesAndSinceUpdateOnBothWindows()
+        Begin("Clocks")
+        Try
+            Run(Sub() MyProject.Forms.TaskScreen.btnAdd.PerformClick())
+            Wait(1200)
+            Dim before As TimeSpan
+            Run(Sub()
+                    Dim task = MyProject.Forms.TaskScreen
+                    Assert.Equal(task.labelStart.Text, MyProject.Forms.SimpleModeScreen.labelSimpleStart.Text)
+                    Assert.Equal(task.labelUpdate.Text, MyProject.Forms.SimpleModeScreen.labelSimpleUpdate.Text)
+                    Assert.InRange(TimeSpan.Parse(task.labelUpdate.Text).TotalSeconds, 1, 2)
+                    before = TimeSpan.Parse(task.labelStart.Text)
+                    task.btnPause.PerformClick()
+                End Sub)
+            Wait(2200)
+            Run(Sub() MyProject.Forms.TaskScreen.btnPause.PerformClick())
+            Wait(300)
+            ' The two paused seconds are taken off both clocks.
+            Run(Sub()
+                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelStart.Text).TotalSeconds, before.TotalSeconds, before.TotalSeconds + 1)
+                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelUpdate.Text).TotalSeconds, 1, 2)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job08_PauseAndContinue_DisablesAddAndFinish()
+        Begin("Pause")
+        Try
+            Run(Sub()
+                    Dim task = MyProject.Forms.TaskScreen
+                    task.PauseProjectToolStripMenuItem.PerformClick()
+                    Assert.Equal("Paused!", task.btnPause.Text)
+                    Assert.Equal("Paused!", MyProject.Forms.SimpleModeScreen.btnSimplePause.Text)
+                    Assert.Equal("Continue Assignment", task.PauseProjectToolStripMenuItem.Text)
+                    Assert.False(task.btnAdd.Enabled)
+                    Assert.False(task.btnFinish.Enabled)
+                    Assert.False(task.FinishProjectToolStripMenuItem.Enabled)
+                    Assert.False(MyProject.Forms.SimpleModeScreen.btnSimpleAdd.Enabled)
+                    Assert.True(task.timerPaused.Enabled)
+                End Sub)
+            Wait(300)
+            Run(Sub()
+                    Dim task = MyProject.Forms.TaskScreen
+                    Assert.Equal("0", task.labelMinutesPaused.Text)
+                    Assert.Equal("minutes", task.labelPausedText.Text)
+                    task.btnPause.PerformClick()
+                    Assert.Equal("Pause", task.btnPause.Text)
+                    Assert.True(task.btnAdd.Enabled)
+                    Assert.True(task.btnFinish.Enabled)
+                    Assert.False(task.timerPaused.Enabled)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job09_BreakReminder_PausesAndShowsTheBreakDialog()
+        Begin("Break")
+        Try
+            Dim boxes = Answer(DialogResult.OK, Sub()
+                                                    Dim task = MyProject.Forms.TaskScreen
+                                                    Assert.True(task.timerTakeABreak.Enabled)
+                                                    task.timerTakeABreak.Interval = 200
+                                                    Dim until As Date = Now.AddSeconds(5)
+                                                    Do While task.btnAdd.Enabled AndAlso Now < until
+                                                        Application.DoEvents()
+                                                        Threading.Thread.Sleep(20)
+                                                    Loop
+                                                End Sub)
+            Assert.Equal({"It's time for a break!"}, boxes)
+            Run(Sub()
+                    Assert.Equal("Paused!", MyProject.Forms.TaskScreen.btnPause.Text)
+                    Assert.False(MyProject.Forms.TaskScreen.timerTakeABreak.Enabled)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job10_SimpleMode_SwitchRestoreAndRememberPosition()
+        Begin("Simple")
+        Try
+            Run(Sub()
+                    Dim task = MyProject.Forms.TaskScreen
+                    task.btnSimple.PerformClick()
+                    Assert.False(task.Visible)
+                    Assert.True(MyProject.Forms.SimpleModeScreen.Visible)
+                    MyProject.Forms.SimpleModeScreen.btnSimpleRestore.PerformClick()
+                    Assert.True(task.Visible)
+                    Assert.False(MyProject.Forms.SimpleModeScreen.Visible)
+                    task.SimpleModeToolStripMenuItem.PerformClick()
+                    Assert.False(task.Visible)
+                    MyProject.Forms.SimpleModeScreen.Location = New Point(33, 44)
+                    Assert.Equal(New Point(33, 44), Settings.SimplePosition)
+                    ' Closing the small window brings the task screen back.
+                    MyProject.Forms.SimpleModeScreen.Close()
+                    Assert.True(task.Visible)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job11_WindowOptions_AlwaysOnTopAndRightToLeftButtons()
+        Begin("Options")
+        Try
+            Run(Sub()
+                    Dim task = MyProject.Forms.TaskScreen
+                    Assert.True(task.TopMost)
+                    task.KeepOnTopToolStripMenuItem.PerformClick()
+                    Assert.False(task.TopMost)
+                    Assert.False(MyProject.Forms.SimpleModeScreen.TopMost)
+                    Assert.False(task.KeepOnTopToolStripMenuItem.Checked)
+                    task.MoveToTheLeftToolStripMenuItem.PerformClick()
+                    Assert.Equal(199, task.btnAdd.Left)
+                    Assert.Equal(8, task.groupPerMinute.Left)
+                    task.MoveToTheLeftToolStripMenuItem.PerformClick()
+                    Assert.Equal(8, task.btnAdd.Left)
+                    Assert.Equal(199, task.groupPerMinute.Left)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job12_Logs_InProgressFinishedWithPayAndTerminated()
+        Begin("Log Job")
+        Dim inProgress As String = ReadLog("P_*_Log-Job_*.txt")
+        Assert.Contains("Assignment Status: In Progress", inProgress)
+        Assert.Contains("TEMPORARY REPORT", inProgress)
+        Assert.DoesNotContain("You earned", inProgress)
+        Assert.Equal({"Work Logged"}, Abandon())
+        Dim terminated As String = ReadLog("P_*_Log-Job_*.txt")
+        Assert.Contains("Assignment Status: Terminated", terminated)
+        Assert.Contains("FINAL REPORT", terminated)
+
+        Run(Sub() Settings.Pay = 12)
+        Begin("Paid Job")
+        Try
+            Assert.Equal({"Question"}, Answer(DialogResult.Yes, Sub() MyProject.Forms.TaskScreen.btnFinish.PerformClick()))
+        Finally
+            Run(Sub()
+                    Settings.Pay = 0
+                    MyProject.Forms.ReportScreen.Close()
+                End Sub)
+        End Try
+        Dim finished As String = ReadLog("P_*_Paid-Job_*.txt")
+        Assert.Contains("Assignment Status: Finished", finished)
+        Assert.Contains("FINAL REPORT", finished)
+        Assert.Contains("- You earned: USD $0.00 on this assignment", finished)
+    End Sub
+
+    <Fact>
+    Public Sub Job12_Logs_PerDayFileCollectsTheReports()
+        Run(Sub()
+                Settings.prefLogDay = True
+                verifyDayFile()
+            End Sub)
+        Begin("Day Job")
+        Try
+            Run(Sub() MyProject.Forms.TaskScreen.btnAdd.PerformClick())
+            Dim day As String = ReadLog("D_*_All-Assignments.txt")
+            Assert.Contains("Assignment Name: Day Job", day)
+            Assert.Contains("- Total Tasks: 1", day)
+            Assert.DoesNotContain("- Total Tasks: 0", day)
+            Assert.Contains("Assignment Name: Day Job", ReadLog("P_*_Day-Job_*.txt"))
+        Finally
+            Abandon()
+            Run(Sub() Settings.prefLogDay = False)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job13_FinishAndReport_AsksThenShowsTheFigures()
+        Run(Sub() Settings.Currency = "EUR")
+        Begin("Report Job")
+        Try
+            Run(Sub()
+                    MyProject.Forms.TaskScreen.btnAdd.PerformClick()
+                    MyProject.Forms.TaskScreen.btnAdd.PerformClick()
+                End Sub)
+            ' Answering No keeps the assignment going.
+            Assert.Equal({"Question"}, Answer(DialogResult.No, Sub() MyProject.Forms.TaskScreen.FinishProjectToolStripMenuItem.PerformClick()))
+            Run(Sub() Assert.True(MyProject.Forms.TaskScreen.Visible))
+            Assert.Equal({"Question"}, Answer(DialogResult.Yes, Sub() MyProject.Forms.TaskScreen.FinishProjectToolStripMenuItem.PerformClick()))
+            Run(Sub()
+                    Dim report = MyProject.Forms.ReportScreen
+                    Assert.True(report.Visible)
+                    Assert.Equal("Report Job", report.labelProjectName.Text)
+                    Assert.Matches("^\d\d/\d\d/\d\d \d\d:\d\d:\d\d$", report.labelStarted.Text)
+                    Assert.Matches("^\d\d/\d\d/\d\d \d\d:\d\d:\d\d$", report.labelEnded.Text)
+                    Assert.Equal("0", report.labelPaused.Text)
+                    Assert.Equal("2", report.labelTasks.Text)
+                    Assert.Matches("^\(\d+ seconds\)$", report.labelSeconds.Text)
+                    Assert.Equal("EUR 0.00", report.labelEarnings.Text)
+                    Assert.Equal("0.00", report.labelProductivity.Text)
+                    report.Close()
+                End Sub)
+        Finally
+            Run(Sub() Settings.Currency = "USD")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job14_ReportActions_NewAssignmentAndMainScreen()
+        For Each action As String In {"New Assign.", "Main Screen"}
+            Begin("Actions")
+            Answer(DialogResult.Yes, Sub() MyProject.Forms.TaskScreen.btnFinish.PerformClick())
+            Run(Sub()
+                    Dim report = MyProject.Forms.ReportScreen
+                    If action = "New Assign." Then
+                        report.btnNewProject.PerformClick()
+                        Assert.True(MyProject.Forms.ProjectName.Visible)
+                        MyProject.Forms.ProjectName.Close()
+                    Else
+                        report.btnMainScreen.PerformClick()
+                        Assert.True(MyProject.Forms.MainScreen.Visible)
+                        MyProject.Forms.MainScreen.Hide()
+                    End If
+                    Assert.True(report.IsDisposed)
+                End Sub)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Job15_HelpMenu_AboutShowsNameAndVersion()
+        Begin("Help")
+        Try
+            Run(Sub()
+                    MyProject.Forms.TaskScreen.AboutToolStripMenuItem.PerformClick()
+                    Dim about = MyProject.Forms.AboutScreen
+                    Assert.True(about.Visible)
+                    Assert.Equal("Task Control", about.labelTitle.Text)
+                    Assert.Equal("Version 6.5.0.0", about.labelVersion.Text)
+                    about.OK_Button.PerformClick()
+                    Assert.True(about.IsDisposed)
                 End Sub)
         Finally
             Abandon()
