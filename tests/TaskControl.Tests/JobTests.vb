@@ -206,6 +206,16 @@ Public Class JobTests
         Finally
             Abandon()
         End Try
+        ' The closed screen's hotkey is gone: the next assignment counts one task a press.
+        Begin("Count Again")
+        Try
+            Run(Sub()
+                    PressKey(MyProject.Forms.TaskScreen, Keys.F2)
+                    Assert.Equal("1", MyProject.Forms.TaskScreen.labelTasksNumber.Text)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
     End Sub
 
     <Fact>
