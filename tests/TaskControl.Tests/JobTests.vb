@@ -236,10 +236,10 @@ Public Class JobTests
             Wait(2200)
             Run(Sub() MyProject.Forms.TaskScreen.btnPause.PerformClick())
             Wait(300)
-            ' The two paused seconds are taken off both clocks.
+            ' The two paused seconds (counted in whole seconds) are taken off both clocks.
             Run(Sub()
-                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelStart.Text).TotalSeconds, before.TotalSeconds, before.TotalSeconds + 1)
-                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelUpdate.Text).TotalSeconds, 1, 2)
+                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelStart.Text).TotalSeconds, before.TotalSeconds - 1, before.TotalSeconds + 1)
+                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelUpdate.Text).TotalSeconds, 0, 2)
                 End Sub)
         Finally
             Abandon()
