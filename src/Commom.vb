@@ -18,9 +18,8 @@ Module Commom
     ''' </summary>
     Dim uniqueTime As String = Format(Now, "hhmmss") & Date.Now.Millisecond
     ''' <summary>
-    ''' This is read once, and the file paths below use this copy rather than the setting's current
-    ''' value, except that log and verifyDayFile point it at the Logs folder they create when the
-    ''' setting is empty.
+    ''' A copy of the setting that log and verifyDayFile take afresh after their folder check, so
+    ''' a folder saved in Preferences during the run is used from the next log on.
     ''' </summary>
     Dim logDir As String = My.Settings.prefLogDir
     Dim DayName As String = Format(Now, "yyyy-MM-dd")
@@ -150,10 +149,10 @@ Module Commom
             System.IO.Directory.CreateDirectory(Application.StartupPath.ToString() + "\Logs\")
             My.Settings.prefLogDir = Application.StartupPath.ToString() + "\Logs\"
             My.Settings.Save()
-            logDir = My.Settings.prefLogDir
         ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir.ToString()) Then
             System.IO.Directory.CreateDirectory(My.Settings.prefLogDir.ToString())
         End If
+        logDir = My.Settings.prefLogDir
 
         ' The project name is trimmed and its spaces become hyphens, so " Big Job " becomes
         ' "Big-Job". Every report for the same project in one run shares this name, and CreateText
@@ -284,10 +283,10 @@ Module Commom
                     System.IO.Directory.CreateDirectory(Application.StartupPath.ToString() + "\Logs\")
                     My.Settings.prefLogDir = Application.StartupPath.ToString() + "\Logs\"
                     My.Settings.Save()
-                    logDir = My.Settings.prefLogDir
                 ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir.ToString()) Then
                     System.IO.Directory.CreateDirectory(My.Settings.prefLogDir.ToString())
                 End If
+                logDir = My.Settings.prefLogDir
                 'check if the file exists
                 If Not System.IO.File.Exists(logDir & "\" & dayFileName) Then
                     'does not exist yet, let's create a blank file, read is not needed

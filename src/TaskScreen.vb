@@ -2,9 +2,9 @@ Option Compare Text
 
 Public Class TaskScreen
     ''' <summary>
-    ''' Shared fields, so they are set once per process, not each time the form opens. Both hold
-    ''' formatted date strings that every tick reads back with CDate, so the two must agree under
-    ''' the current culture.
+    ''' Shared fields, so the shared handlers can read them; Load sets both for each assignment. Both
+    ''' hold formatted date strings that every tick reads back with CDate, so the two must agree
+    ''' under the current culture.
     ''' </summary>
     Shared Started = FormatDateTime(Now())
     Shared Updated = FormatDateTime(Now())
@@ -41,6 +41,8 @@ Public Class TaskScreen
     End Sub
 
     Private Sub TaskScreen_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Started = FormatDateTime(Now())
+        Updated = FormatDateTime(Now())
         SimpleModeScreen.Text = labelProjectName.Text
 
         If My.Settings.prefLogDay = True And My.Settings.prefLogProj = True Then

@@ -32,8 +32,9 @@ Public Class prefProgram
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        ' CreateDirectory also builds any missing parent folders, so the saved path exists.
-        If System.IO.Directory.Exists(txtLogDir.Text.ToString()) = False Then
+        ' CreateDirectory also builds any missing parent folders, so the saved path exists. A path
+        ' shorter than 3 characters is unset, as in Commom.log, which then uses the Logs folder.
+        If Len(Trim(txtLogDir.Text)) >= 3 And System.IO.Directory.Exists(txtLogDir.Text.ToString()) = False Then
             System.IO.Directory.CreateDirectory(txtLogDir.Text.ToString())
         End If
 

@@ -141,10 +141,37 @@ Public Class JobTests
                     MyProject.Forms.prefProgram.Close()
                     MyProject.Forms.MainScreen.Hide()
                 End Sub)
+            ' The next assignment in the same run logs into the folder just saved.
+            Begin("Chosen Folder")
+            Abandon()
+            Assert.Single(Directory.GetFiles(newDir, "P_*_Chosen-Folder_*.txt"))
         Finally
             Run(Sub()
                     Settings.prefLogDir = LogDir
                     Settings.prefHotKey = "F2"
+                    Settings.prefNotTake = True
+                End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job04_Preferences_SaveWithNoLogFolderYetStoresTheBoxes()
+        ' Fresh settings name no log folder: Save creates none and leaves it unset.
+        Run(Sub()
+                Settings.prefLogDir = ""
+                MyProject.Forms.prefProgram.Show()
+                MyProject.Forms.prefProgram.chkTake.Checked = False
+            End Sub)
+        Try
+            Assert.Equal({"Preferences"}, Answer(DialogResult.OK, Sub() MyProject.Forms.prefProgram.btnSave.PerformClick()))
+            Run(Sub()
+                    Assert.Equal("", Settings.prefLogDir)
+                    Assert.False(Settings.prefNotTake)
+                End Sub)
+        Finally
+            Run(Sub()
+                    MyProject.Forms.prefProgram.Close()
+                    Settings.prefLogDir = LogDir
                     Settings.prefNotTake = True
                 End Sub)
         End Try
@@ -240,6 +267,17 @@ Public Class JobTests
             Run(Sub()
                     Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelStart.Text).TotalSeconds, before.TotalSeconds - 1, before.TotalSeconds + 1)
                     Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelUpdate.Text).TotalSeconds, 0, 2)
+                End Sub)
+        Finally
+            Abandon()
+        End Try
+        ' A second assignment in the same run counts from its own start.
+        Begin("Clocks Again")
+        Try
+            Wait(300)
+            Run(Sub()
+                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.TaskScreen.labelStart.Text).TotalSeconds, 0, 1)
+                    Assert.InRange(TimeSpan.Parse(MyProject.Forms.SimpleModeScreen.labelSimpleStart.Text).TotalSeconds, 0, 1)
                 End Sub)
         Finally
             Abandon()
