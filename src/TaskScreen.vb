@@ -42,7 +42,7 @@ Public Class TaskScreen
 
     Private Sub TaskScreen_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Started = FormatDateTime(Now())
-        Updated = FormatDateTime(Now())
+        Updated = Started
         SimpleModeScreen.Text = labelProjectName.Text
 
         If My.Settings.prefLogDay = True And My.Settings.prefLogProj = True Then
