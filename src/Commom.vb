@@ -170,9 +170,9 @@ Module Commom
         logline = logline & "--------------------------------------------\n\n- Total Tasks: " & totalTasks & "\n- Total Minutes: " & totalMinute & "\n\n"
         'add the pay if user is paid
         If My.Settings.Pay > 0 Then
-            ' The rate per minute is rounded to 3 places before multiplying. At 25 per hour that
-            ' is 0.417, so 90 minutes shows 37.53.
-            pay = FormatNumber(My.Settings.Pay / 60, 3)
+            ' The rate per minute is not rounded before multiplying, so 25 per hour for 90 minutes
+            ' shows 37.50.
+            pay = My.Settings.Pay / 60
             logline = logline & "- You earned: " & My.Settings.Currency & " $" & FormatNumber(totalMinute * pay, 2) & " on this assignment\n\n"
         End If
         logline = logline & "log generated at: " & FormatDateTime(Now) & "\n" & "============================================\n\n\n"

@@ -433,7 +433,7 @@ Partial Class TaskScreen
         Me.MainMenuStrip = Me.menuTask
         Me.MaximizeBox = False
         Me.Name = "TaskScreen"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "BRIRAREN Task Control :: Working"
         CType(Me.VisualStyler1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.menuTask.ResumeLayout(False)

@@ -23,7 +23,7 @@ Public Class TaskScreen
 
     Private Sub kbHook_KeyDown(ByVal Key As System.Windows.Forms.Keys) Handles kbHook.KeyDown
 
-        If My.Settings.prefHotKey = Key.ToString Then
+        If My.Settings.prefHotKey = Key.ToString And isPaused = 0 Then
             btnAdd_Click(kbHook, EventArgs.Empty)
         End If
 
@@ -288,9 +288,9 @@ Public Class TaskScreen
             minutesWorked = DateDiff(DateInterval.Minute, CDate(Started), CDate(FormatDateTime(Now()))) - pauseTrack
             ' Pauses count only in whole minutes, so seconds are taken off as pauseTrack * 60.
             secondsWorked = DateDiff(DateInterval.Second, CDate(Started), CDate(FormatDateTime(Now()))) - pauseTrack * 60
-            ' A string of three decimals that is turned back into a number below. Example: Pay 12
-            ' gives 0.200, and 45 minutes earns 9.00.
-            payPerMinute = FormatNumber(My.Settings.Pay / 60, 3)
+            ' A string that is turned back into a number below, unrounded so that Pay 10 and 60
+            ' minutes earn 10.00.
+            payPerMinute = My.Settings.Pay / 60
 
             ' Logged before the window closes, and with Closing already 1 it is the only log for
             ' this finish.

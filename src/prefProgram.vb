@@ -41,7 +41,7 @@ Public Class prefProgram
         My.Settings.prefLogDir = txtLogDir.Text.ToString()
         My.Settings.prefNotTake = chkTake.Checked
         My.Settings.prefNotCustomMinutes = 15
-        My.Settings.prefHotKey = comboHotKey.SelectedItem.ToString()
+        My.Settings.prefHotKey = comboHotKey.Text
         My.Settings.prefAutoSimple = chkAutoSimple.Checked
         My.Settings.prefSimpleTop = chkTaskTop.Checked
 

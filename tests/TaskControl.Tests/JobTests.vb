@@ -155,10 +155,12 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_Preferences_SaveWithNoLogFolderYetStoresTheBoxes()
-        ' Fresh settings name no log folder: Save creates none and leaves it unset.
+    Public Sub Job04_Preferences_SaveWithNoLogFolderYetOrAnUnlistedHotKeyStoresTheBoxes()
+        ' Fresh settings name no log folder: Save creates none and leaves it unset. A stored key
+        ' outside F1-F12 selects nothing in the hotkey box, and Save still stores the boxes.
         Run(Sub()
                 Settings.prefLogDir = ""
+                Settings.prefHotKey = "F13"
                 MyProject.Forms.prefProgram.Show()
                 MyProject.Forms.prefProgram.chkTake.Checked = False
             End Sub)
@@ -173,6 +175,7 @@ Public Class JobTests
                     MyProject.Forms.prefProgram.Close()
                     Settings.prefLogDir = LogDir
                     Settings.prefNotTake = True
+                    Settings.prefHotKey = "F2"
                 End Sub)
         End Try
     End Sub
@@ -299,6 +302,10 @@ Public Class JobTests
                     Assert.False(task.FinishProjectToolStripMenuItem.Enabled)
                     Assert.False(MyProject.Forms.SimpleModeScreen.btnSimpleAdd.Enabled)
                     Assert.True(task.timerPaused.Enabled)
+                    ' The hotkey adds nothing either, and the update clock stays still.
+                    PressKey(task, Keys.F2)
+                    Assert.Equal("0", task.labelTasksNumber.Text)
+                    Assert.False(task.timerUpdate.Enabled)
                 End Sub)
             Wait(300)
             Run(Sub()
@@ -438,12 +445,17 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job13_FinishAndReport_AsksThenShowsTheFigures()
-        Run(Sub() Settings.Currency = "EUR")
+        Run(Sub()
+                Settings.Currency = "EUR"
+                Settings.Pay = 10
+            End Sub)
         Begin("Report Job")
         Try
             Run(Sub()
                     MyProject.Forms.TaskScreen.btnAdd.PerformClick()
                     MyProject.Forms.TaskScreen.btnAdd.PerformClick()
+                    ' As if the assignment had begun an hour ago.
+                    GetType(TaskScreen).GetField("Started", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, FormatDateTime(Now.AddHours(-1)))
                 End Sub)
             ' Answering No keeps the assignment going.
             Assert.Equal({"Question"}, Answer(DialogResult.No, Sub() MyProject.Forms.TaskScreen.FinishProjectToolStripMenuItem.PerformClick()))
@@ -458,12 +470,16 @@ Public Class JobTests
                     Assert.Equal("0", report.labelPaused.Text)
                     Assert.Equal("2", report.labelTasks.Text)
                     Assert.Matches("^\(\d+ seconds\)$", report.labelSeconds.Text)
-                    Assert.Equal("EUR 0.00", report.labelEarnings.Text)
+                    Assert.Equal("60", report.labelMinutes.Text)
+                    Assert.Equal("EUR 10.00", report.labelEarnings.Text)
                     Assert.Equal("0.00", report.labelProductivity.Text)
                     report.Close()
                 End Sub)
         Finally
-            Run(Sub() Settings.Currency = "USD")
+            Run(Sub()
+                    Settings.Currency = "USD"
+                    Settings.Pay = 0
+                End Sub)
         End Try
     End Sub
 

@@ -55,14 +55,14 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub Log_EarningsUseTheRatePerMinuteRoundedToThreePlaces()
+    Public Sub Log_EarningsUseTheUnroundedRatePerMinute()
         Run(Sub()
                 Settings.Pay = 25
                 Commom.log("Rate Job", "project", "Finished", "a", "b", "c", "", "", 0, 3, 90, 0)
                 Settings.Pay = 0
             End Sub)
-        ' 25 an hour is 0.417 a minute, so 90 minutes earn 37.53.
-        Assert.Contains("- You earned: USD $37.53 on this assignment", ReadLog("P_*_Rate-Job_*.txt"))
+        ' 25 an hour for 90 minutes earns 37.50, not 90 times 0.417.
+        Assert.Contains("- You earned: USD $37.50 on this assignment", ReadLog("P_*_Rate-Job_*.txt"))
     End Sub
 
     <Fact>
