@@ -243,8 +243,8 @@ Public Class TaskScreen
     ''' <summary>
     ''' Load passes 0 and every other call passes 1 as the last argument to Commom.log.
     ''' </summary>
-    Private Function logWork(ByRef savedDayFile As Integer) As Object
-        Commom.log(labelProjectName.Text, type, "In Progress", Started, "--", Updated, pauseStarted, pauseEnded, pauseTrack, labelTasksNumber.Text, savedStart / 60, savedDayFile)
+    Private Function logWork(ByRef dayLogSaved As Integer) As Object
+        Commom.log(labelProjectName.Text, type, "In Progress", Started, "--", Updated, pauseStarted, pauseEnded, pauseTrack, labelTasksNumber.Text, savedStart / 60, dayLogSaved)
     End Function
 
     Private Sub timerCron_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerCron.Tick
