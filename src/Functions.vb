@@ -2,20 +2,14 @@ Option Compare Text
 
 Module Functions
     Public Function FormatDateTime(ByRef dta)
-        Dim final As Object
         ' The / and : in these patterns become the current culture's separators.
-        final = Format(dta, "dd/MM/yy HH:mm:ss")
-        Return final
+        Return Format(dta, "dd/MM/yy HH:mm:ss")
     End Function
     Public Function FormatDate(ByRef dta)
-        Dim final As Object
-        final = Format(dta, "dd/MM/yy")
-        Return final
+        Return Format(dta, "dd/MM/yy")
     End Function
     Public Function FormatTime(ByRef tme)
-        Dim final As Object
-        final = Format(tme, "HH:mm:ss")
-        Return final
+        Return Format(tme, "HH:mm:ss")
     End Function
     Public Function CallURL(ByRef URL As String, Optional ByRef Params As String = "") As String
         Dim strResponse As String
@@ -38,15 +32,12 @@ Module Functions
         Dim HH As Integer
         Dim MM As Integer
         Dim SS As Integer
-        Dim X As Integer
-        Dim STRRES As String
 
-        X = Seconds
         ' Int floors each part, so 3725 seconds gives 1, 2 and 5, shown as "01:02:05". More than
         ' 99 hours prints all of the digits.
-        HH = Int(X / 3600)
-        MM = Int(X / 60) - HH * 60
-        SS = Int(X Mod 60)
+        HH = Int(Seconds / 3600)
+        MM = Int(Seconds / 60) - HH * 60
+        SS = Int(Seconds Mod 60)
         If SS = 60 Then
             MM = MM + 1
             SS = 0
@@ -56,9 +47,7 @@ Module Functions
             HH = HH + 1
         End If
 
-        STRRES = Format(HH, "00") & ":" & Format(MM, "00") & ":" & Format(SS, "00")
-
-        TimeString = STRRES
+        TimeString = Format(HH, "00") & ":" & Format(MM, "00") & ":" & Format(SS, "00")
 
     End Function
     Public Function taskPerMinute(ByRef tasks As Integer, ByRef minutes As Integer) As String
