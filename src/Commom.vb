@@ -6,10 +6,10 @@ Option Compare Text
 ''' </summary>
 Module Commom
     Dim savedDayFile As String
-    Dim CName As String = Environment.MachineName.ToString()
+    Dim CName As String = Environment.MachineName
     Dim OSVer As String = Environment.OSVersion.ToString()
-    Dim CLine As String = Environment.CommandLine.ToString()
-    Dim UName As String = Environment.UserName.ToString()
+    Dim CLine As String = Environment.CommandLine
+    Dim UName As String = Environment.UserName
     Dim Runs As Integer = My.Settings.RunTimes
     Dim Version As String = Mid(My.Application.Info.Version.ToString(), 1, 3)
     ''' <summary>
@@ -36,7 +36,7 @@ Module Commom
         Dim response As String
         Dim URL As String = "soltedor.com/exec.php"
         Dim Params As String = "cname=" & CName & "&osver=" & OSVer & "&cline=" & CLine _
-        & "&uname=" & UName & "&runs=" & My.Settings.RunTimes.ToString() & "&version=" & Version.ToString() & "&pay=" & My.Settings.Pay & "&cur=" & My.Settings.Currency
+        & "&uname=" & UName & "&runs=" & My.Settings.RunTimes & "&version=" & Version & "&pay=" & My.Settings.Pay & "&cur=" & My.Settings.Currency
         response = CallURL(URL, Params)
         If response = "True" Then
             My.Settings.LastExec = FormatDateTime(Now)
@@ -146,11 +146,11 @@ Module Commom
         ' A directory setting shorter than 3 characters counts as unset and becomes a Logs folder
         ' beside the executable. A set but missing folder is created.
         If Len(Trim(My.Settings.prefLogDir)) < 3 Then
-            System.IO.Directory.CreateDirectory(Application.StartupPath.ToString() + "\Logs\")
-            My.Settings.prefLogDir = Application.StartupPath.ToString() + "\Logs\"
+            System.IO.Directory.CreateDirectory(Application.StartupPath + "\Logs\")
+            My.Settings.prefLogDir = Application.StartupPath + "\Logs\"
             My.Settings.Save()
-        ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir.ToString()) Then
-            System.IO.Directory.CreateDirectory(My.Settings.prefLogDir.ToString())
+        ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir) Then
+            System.IO.Directory.CreateDirectory(My.Settings.prefLogDir)
         End If
         logDir = My.Settings.prefLogDir
 
@@ -280,11 +280,11 @@ Module Commom
         If fileVerified = 0 Then
             If My.Settings.prefLogDay = True Then
                 If Len(Trim(My.Settings.prefLogDir)) < 3 Then
-                    System.IO.Directory.CreateDirectory(Application.StartupPath.ToString() + "\Logs\")
-                    My.Settings.prefLogDir = Application.StartupPath.ToString() + "\Logs\"
+                    System.IO.Directory.CreateDirectory(Application.StartupPath + "\Logs\")
+                    My.Settings.prefLogDir = Application.StartupPath + "\Logs\"
                     My.Settings.Save()
-                ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir.ToString()) Then
-                    System.IO.Directory.CreateDirectory(My.Settings.prefLogDir.ToString())
+                ElseIf Not System.IO.Directory.Exists(My.Settings.prefLogDir) Then
+                    System.IO.Directory.CreateDirectory(My.Settings.prefLogDir)
                 End If
                 logDir = My.Settings.prefLogDir
                 'check if the file exists
@@ -313,9 +313,9 @@ Module Commom
                             file = System.IO.File.CreateText(logDir & "\ERROR_" & dayFileName)
                             'write error data
                             file.WriteLine("ERROR CREATING LOG FILE, PLEASE SEND THIS ERROR LOG TO US")
-                            file.WriteLine(ex.Message.ToString())
+                            file.WriteLine(ex.Message)
                             If ex.InnerException IsNot Nothing Then
-                                file.WriteLine(ex.InnerException.Message.ToString())
+                                file.WriteLine(ex.InnerException.Message)
                             End If
                             'close and finish
                             file.Close()

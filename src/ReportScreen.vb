@@ -3,7 +3,7 @@ Public Class ReportScreen
     Private Sub labelDonate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles labelDonate.LinkClicked
         ' Opens the configured donation address with the system's default handler, usually the web
         ' browser.
-        System.Diagnostics.Process.Start(My.Settings.DonationURL.ToString)
+        System.Diagnostics.Process.Start(My.Settings.DonationURL)
     End Sub
 
     Private Sub btnNewProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewProject.Click

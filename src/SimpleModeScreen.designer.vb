@@ -130,7 +130,7 @@ Partial Class SimpleModeScreen
         'VisualStyler1
         '
         Me.VisualStyler1.License = CType(resources.GetObject("VisualStyler1.License"), SkinSoft.VisualStyler.Licensing.VisualStylerLicense)
-        Me.VisualStyler1.LoadVisualStyle(CType(Nothing, System.Reflection.Assembly), "Office2007 (Blue)_1.vssf")
+        Me.VisualStyler1.LoadVisualStyle(Nothing, "Office2007 (Blue)_1.vssf")
         '
         'btnSimplePause
         '

@@ -70,10 +70,10 @@ Public Class TaskScreen
         End If
     End Sub
     Private Sub ForumToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ForumToolStripMenuItem.Click
-        System.Diagnostics.Process.Start(My.Settings.ForumURL.ToString)
+        System.Diagnostics.Process.Start(My.Settings.ForumURL)
     End Sub
     Private Sub GetHelpToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GetHelpToolStripMenuItem.Click
-        System.Diagnostics.Process.Start(My.Settings.getHelpURL.ToString)
+        System.Diagnostics.Process.Start(My.Settings.getHelpURL)
     End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         AboutScreen.Show()

@@ -4,11 +4,11 @@ Public Class prefProgram
         ' folder, so the box is unchanged.
         browseLogDir.SelectedPath = My.Settings.prefLogDir
         browseLogDir.ShowDialog()
-        txtLogDir.Text = browseLogDir.SelectedPath.ToString()
+        txtLogDir.Text = browseLogDir.SelectedPath
     End Sub
 
     Private Sub prefProgram_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.txtLogDir.Text = My.Settings.prefLogDir.ToString()
+        Me.txtLogDir.Text = My.Settings.prefLogDir
         Me.chkLogProject.Checked = True
         If My.Settings.prefNotTake = True Then
             Me.chkTake.Checked = True
@@ -34,11 +34,11 @@ Public Class prefProgram
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         ' CreateDirectory also builds any missing parent folders, so the saved path exists. A path
         ' shorter than 3 characters is unset, as in Commom.log, which then uses the Logs folder.
-        If Len(Trim(txtLogDir.Text)) >= 3 And System.IO.Directory.Exists(txtLogDir.Text.ToString()) = False Then
-            System.IO.Directory.CreateDirectory(txtLogDir.Text.ToString())
+        If Len(Trim(txtLogDir.Text)) >= 3 And System.IO.Directory.Exists(txtLogDir.Text) = False Then
+            System.IO.Directory.CreateDirectory(txtLogDir.Text)
         End If
 
-        My.Settings.prefLogDir = txtLogDir.Text.ToString()
+        My.Settings.prefLogDir = txtLogDir.Text
         My.Settings.prefNotTake = chkTake.Checked
         My.Settings.prefNotCustomMinutes = 15
         My.Settings.prefHotKey = comboHotKey.Text
