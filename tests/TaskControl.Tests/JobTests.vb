@@ -1,13 +1,13 @@
 Imports TaskControl.Tests.AppFixture
 
-''' <summary>One test a job of shared/JOBS.md, through the forms and modules as the program joins them.</summary>
+''' <summary>One test a job of the program, through the forms and modules as the program joins them.</summary>
 <Collection("App")>
 Public Class JobTests
 
     Private Const RunCounted As String = "name=""RunTimes""[^>]*>\s*<value>1</value>"
 
     <Fact>
-    Public Sub Job01_Start_FirstRunResetsSettingsAndShowsMainScreen()
+    Public Sub Start_FirstRunResetsSettingsAndShowsMainScreen()
         ' The program itself, started as the README does, with settings of its own: the splash
         ' screen's first-run reset saves runOnce, and the main screen's Load counts the run.
         Dim home As String = Path.Combine(Root, "start")
@@ -35,7 +35,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_UsageReport_SendsTheProgramsDetailsAndStoresLastExec()
+    Public Sub UsageReport_SendsTheProgramsDetailsAndStoresLastExec()
         Dim port As Integer = FreePort()
         Dim received As String = Path.Combine(Root, "received.txt")
         Dim server As New UpdateServer.StandInServer(port, "6.5", received)
@@ -64,7 +64,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_UsageReport_ServerDownReturnsFalseAndReenablesStart()
+    Public Sub UsageReport_ServerDownReturnsFalseAndReenablesStart()
         Run(Sub()
                 Settings.LastExec = ""
                 Assert.False(saveInformation())
@@ -75,7 +75,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_CheckForUpdates_NewerVersionOrNoNews()
+    Public Sub CheckForUpdates_NewerVersionOrNoNews()
         Dim port As Integer = FreePort()
         Dim saved As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
@@ -110,7 +110,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_Preferences_ShowsAndSavesTheSettings()
+    Public Sub Preferences_ShowsAndSavesTheSettings()
         Dim newDir As String = Path.Combine(Root, "chosen", "logs")
         Run(Sub()
                 Settings.prefHotKey = "F5"
@@ -155,7 +155,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_Preferences_SaveWithNoLogFolderYetOrAnUnlistedHotKeyStoresTheBoxes()
+    Public Sub Preferences_SaveWithNoLogFolderYetOrAnUnlistedHotKeyStoresTheBoxes()
         ' Fresh settings name no log folder: Save creates none and leaves it unset. A stored key
         ' outside F1-F12 selects nothing in the hotkey box, and Save still stores the boxes.
         Run(Sub()
@@ -181,7 +181,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_BeginAssignment_RefusesEmptyNameAndRemembersNames()
+    Public Sub BeginAssignment_RefusesEmptyNameAndRemembersNames()
         Run(Sub() Settings.AutoComplete = "")
         Dim boxes = Answer(DialogResult.OK, Sub()
                                                 MyProject.Forms.ProjectName.Show()
@@ -212,7 +212,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_CountTasks_AddRemoveAndHotkeyOnBothWindows()
+    Public Sub CountTasks_AddRemoveAndHotkeyOnBothWindows()
         Begin("Count")
         Try
             Run(Sub()
@@ -249,7 +249,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_Clocks_SinceStartLessPausesAndSinceUpdateOnBothWindows()
+    Public Sub Clocks_SinceStartLessPausesAndSinceUpdateOnBothWindows()
         Begin("Clocks")
         Try
             Run(Sub() MyProject.Forms.TaskScreen.btnAdd.PerformClick())
@@ -288,7 +288,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_PauseAndContinue_DisablesAddAndFinish()
+    Public Sub PauseAndContinue_DisablesAddAndFinish()
         Begin("Pause")
         Try
             Run(Sub()
@@ -324,7 +324,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_BreakReminder_PausesAndShowsTheBreakDialog()
+    Public Sub BreakReminder_PausesAndShowsTheBreakDialog()
         Begin("Break")
         Try
             Dim boxes = Answer(DialogResult.OK, Sub()
@@ -348,7 +348,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_SimpleMode_SwitchRestoreAndRememberPosition()
+    Public Sub SimpleMode_SwitchRestoreAndRememberPosition()
         Begin("Simple")
         Try
             Run(Sub()
@@ -373,7 +373,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job11_WindowOptions_AlwaysOnTopAndRightToLeftButtons()
+    Public Sub WindowOptions_AlwaysOnTopAndRightToLeftButtons()
         Begin("Options")
         Try
             Run(Sub()
@@ -396,7 +396,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job12_Logs_InProgressFinishedWithPayAndTerminated()
+    Public Sub Logs_InProgressFinishedWithPayAndTerminated()
         Begin("Log Job")
         Dim inProgress As String = ReadLog("P_*_Log-Job_*.txt")
         Assert.Contains("Assignment Status: In Progress", inProgress)
@@ -424,7 +424,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job12_Logs_PerDayFileCollectsTheReports()
+    Public Sub Logs_PerDayFileCollectsTheReports()
         Run(Sub()
                 Settings.prefLogDay = True
                 verifyDayFile()
@@ -444,7 +444,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_FinishAndReport_AsksThenShowsTheFigures()
+    Public Sub FinishAndReport_AsksThenShowsTheFigures()
         Run(Sub()
                 Settings.Currency = "EUR"
                 Settings.Pay = 10
@@ -484,7 +484,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job14_ReportActions_NewAssignmentAndMainScreen()
+    Public Sub ReportActions_NewAssignmentAndMainScreen()
         For Each action As String In {"New Assign.", "Main Screen"}
             Begin("Actions")
             Answer(DialogResult.Yes, Sub() MyProject.Forms.TaskScreen.btnFinish.PerformClick())
@@ -505,7 +505,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job15_HelpMenu_AboutShowsNameAndVersion()
+    Public Sub HelpMenu_AboutShowsNameAndVersion()
         Begin("Help")
         Try
             Run(Sub()
