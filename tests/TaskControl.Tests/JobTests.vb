@@ -30,7 +30,7 @@ Public Class JobTests
         End Try
         Dim saved As String = File.ReadAllText(config)
         Assert.Matches("name=""runOnce""[^>]*>\s*<value>1</value>", saved)
-        Assert.Matches("name=""RunTimes""[^>]*>\s*<value>1</value>", saved)
+        Assert.Matches(RunCounted, saved)
         Assert.Matches("name=""Currency""[^>]*>\s*<value>USD</value>", saved)
     End Sub
 
